@@ -35,28 +35,30 @@ Public Class frmMain
             If txtDir.Text <> "" Then
                 ' Relative names resolve against the current directory, and each scan overwrites
                 ' both lists.
-                Dim fileW As StreamWriter = New StreamWriter("filelist.txt")
-                Dim dirW As StreamWriter = New StreamWriter("dirlist.txt")
-                Dim s As String
-                Dim f As String
-                Dim fil As Integer = 0
-                Dim dir As Integer = 0
-                ' Only the top level is read; subfolders are not searched.
-                For Each f In Directory.GetFiles(txtDir.Text)
-                    fileW.WriteLine(Path.GetFullPath(f))
-                    txtFiles.AppendText(Path.GetFileName(f) & vbNewLine)
-                    fil = fil + 1
-                Next
-                fileW.Close()
-                For Each s In Directory.GetDirectories(txtDir.Text)
-                    dirW.WriteLine(Path.GetFullPath(s))
-                    txtDirs.AppendText(Path.GetFileName(s) & vbNewLine)
-                    dir = dir + 1
-                Next
-                dirW.Close()
-                ' The Integer counts are converted to text implicitly.
-                FileCount.Text = fil
-                DirCount.Text = dir
+                Using fileW As StreamWriter = New StreamWriter("filelist.txt"), dirW As StreamWriter = New StreamWriter("dirlist.txt")
+                    txtFiles.Clear()
+                    txtDirs.Clear()
+                    Dim s As String
+                    Dim f As String
+                    Dim fil As Integer = 0
+                    Dim dir As Integer = 0
+                    ' Only the top level is read; subfolders are not searched.
+                    For Each f In Directory.GetFiles(txtDir.Text)
+                        fileW.WriteLine(Path.GetFullPath(f))
+                        txtFiles.AppendText(Path.GetFileName(f) & vbNewLine)
+                        fil = fil + 1
+                    Next
+                    fileW.Close()
+                    For Each s In Directory.GetDirectories(txtDir.Text)
+                        dirW.WriteLine(Path.GetFullPath(s))
+                        txtDirs.AppendText(Path.GetFileName(s) & vbNewLine)
+                        dir = dir + 1
+                    Next
+                    dirW.Close()
+                    ' The Integer counts are converted to text implicitly.
+                    FileCount.Text = fil
+                    DirCount.Text = dir
+                End Using
             End If
         Catch exception As System.Exception
             MessageBox.Show("Error: " & exception.Message)
