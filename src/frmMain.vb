@@ -38,6 +38,8 @@ Public Class frmMain
                 Using fileW As StreamWriter = New StreamWriter("filelist.txt"), dirW As StreamWriter = New StreamWriter("dirlist.txt")
                     txtFiles.Clear()
                     txtDirs.Clear()
+                    FileCount.Text = ""
+                    DirCount.Text = ""
                     Dim s As String
                     Dim f As String
                     Dim fil As Integer = 0

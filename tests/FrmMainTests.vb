@@ -156,12 +156,16 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub AFailedScanShowsTheErrorAndTheNextScanWorks()
+        Dim scan As String = MakeFolder("scan", {"a.txt"}, {})
         Dim main As frmMain = Start()
+        main.txtDir.Text = scan
+        main.btnGo.PerformClick()
         main.txtDir.Text = Path.Combine(root, "missing")
         Assert.StartsWith("Error: ", ClickAndCloseBox(main.btnGo))
         Assert.Equal("", main.FileCount.Text)
+        Assert.Equal("", main.txtFiles.Text)
 
-        main.txtDir.Text = MakeFolder("scan", {"a.txt"}, {})
+        main.txtDir.Text = scan
         Assert.Null(ClickAndCloseBox(main.btnGo))
         Assert.Equal("1", main.FileCount.Text)
     End Sub
