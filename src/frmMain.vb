@@ -70,7 +70,7 @@ Public Class frmMain
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Dim DR As DialogResult = DirD.ShowDialog()
         If DR = DialogResult.OK Then
-            txtDir.Text = DirD.SelectedPath.ToString
+            txtDir.Text = DirD.SelectedPath
         End If
     End Sub
 
@@ -112,7 +112,7 @@ Public Class frmMain
     Private Sub btnFileBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFileBrowse.Click
         Dim FR As DialogResult = FileD.ShowDialog()
         If FR = DialogResult.OK Then
-            txtExePath.Text = FileD.FileName.ToString
+            txtExePath.Text = FileD.FileName
         End If
     End Sub
 
