@@ -85,10 +85,9 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Despite its name this handles Closing. It removes both lists so they do not outlive the
-    ''' session.
+    ''' It removes both lists so they do not outlive the session.
     ''' </summary>
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmMain_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If System.IO.File.Exists("filelist.txt") Then
             System.IO.File.Delete("filelist.txt")
         End If
