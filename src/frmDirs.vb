@@ -10,12 +10,12 @@ Public Class frmDirs
 
     Private Sub frmDirs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If File.Exists("dirlist.txt") = True Then
-            Dim dirname As New StreamReader("dirlist.txt")
+            Dim reader As New StreamReader("dirlist.txt")
             ' The body runs before Peek is checked, so an empty file still appends one blank line.
             Do
-                txtDirs.AppendText(dirname.ReadLine & ControlChars.CrLf)
-            Loop Until dirname.Peek = -1
-            dirname.Close()
+                txtDirs.AppendText(reader.ReadLine & ControlChars.CrLf)
+            Loop Until reader.Peek = -1
+            reader.Close()
         End If
     End Sub
 

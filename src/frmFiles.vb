@@ -10,13 +10,13 @@ Public Class frmFiles
 
     Private Sub frmFiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If File.Exists("filelist.txt") = True Then
-            Dim filename As New StreamReader("filelist.txt")
+            Dim reader As New StreamReader("filelist.txt")
             ' Peek is tested only after the first read, so an empty list shows a single blank
             ' line.
             Do
-                txtFiles.AppendText(filename.ReadLine & ControlChars.CrLf)
-            Loop Until filename.Peek = -1
-            filename.Close()
+                txtFiles.AppendText(reader.ReadLine & ControlChars.CrLf)
+            Loop Until reader.Peek = -1
+            reader.Close()
         End If
     End Sub
 

@@ -80,8 +80,8 @@ Public Class frmMain
     End Sub
 
     Private Sub ExpDirs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpDirs.Click
-        Dim frmF As New frmDirs
-        frmF.Show()
+        Dim frmD As New frmDirs
+        frmD.Show()
     End Sub
 
     ''' <summary>
